@@ -23,27 +23,24 @@ Public Class frmMainWin
         Me.Close()
     End Sub
 
-    ''' <summary>
-    ''' The Handles clause, not the method name, ties this to the Web Site button.
-    ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdWebSite.Click
+    Private Sub cmdWebSite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdWebSite.Click
         frmWebSite.Show()
         frmWebSite.txtReferenceBox.Text = txtAuthors.Text & ". " & txtPubYear.Text & ". " & txtSourceTitle.Text & ". [WWW]. " & txtWebAddress.Text & ". (" & txtDateAccessed.Text & ")."
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBook.Click
+    Private Sub cmdBook_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBook.Click
         frmBook.Show()
         ' Unlike the other formats, this text ends with a space after the final full stop.
         frmBook.txtReferenceBox.Text = txtAuthors.Text & ". " & txtPubYear.Text & ". " & txtSourceTitle.Text & ". " & txtEdition.Text & ". " & txtPlacePublished.Text & ". " & txtPublisher.Text & ". "
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPresentation.Click
+    Private Sub cmdPresentation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPresentation.Click
         frmPresentation.Show()
         ' The date accessed box supplies the date here, and no web address is added.
         frmPresentation.txtReferenceBox.Text = txtAuthors.Text & ". " & txtPubYear.Text & ". " & txtSourceTitle.Text & ". " & txtPlacePublished.Text & ". " & txtDateAccessed.Text & "."
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPodcast.Click
+    Private Sub cmdPodcast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPodcast.Click
         frmPodcast.Show()
         frmPodcast.txtReferenceBox.Text = txtAuthors.Text & ". " & txtPubYear.Text & ". " & txtSourceTitle.Text & ". [Audio Podcast]. " & txtWebAddress.Text & ". (" & txtDateAccessed.Text & ")."
     End Sub
