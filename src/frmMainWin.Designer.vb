@@ -49,12 +49,12 @@ Partial Class frmMainWin
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.cmdJournal = New System.Windows.Forms.Button()
         Me.grpSelectMedia = New System.Windows.Forms.GroupBox()
         Me.cmdBook = New System.Windows.Forms.Button()
         Me.cmdPresentation = New System.Windows.Forms.Button()
         Me.cmdPodcast = New System.Windows.Forms.Button()
-        Me.Button3 = New System.Windows.Forms.Button()
+        Me.cmdBlog = New System.Windows.Forms.Button()
         Me.cmdWebSite = New System.Windows.Forms.Button()
         Me.ApplicationToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.QuitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -346,17 +346,17 @@ Partial Class frmMainWin
         Me.Label2.TabIndex = 4
         Me.Label2.Text = "Authors:"
         '
-        'Button1
+        'cmdJournal
         '
-        Me.Button1.BackColor = System.Drawing.Color.Silver
-        Me.Button1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button1.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button1.Location = New System.Drawing.Point(6, 19)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(99, 23)
-        Me.Button1.TabIndex = 7
-        Me.Button1.Text = "Journal"
-        Me.Button1.UseVisualStyleBackColor = False
+        Me.cmdJournal.BackColor = System.Drawing.Color.Silver
+        Me.cmdJournal.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.cmdJournal.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdJournal.Location = New System.Drawing.Point(6, 19)
+        Me.cmdJournal.Name = "cmdJournal"
+        Me.cmdJournal.Size = New System.Drawing.Size(99, 23)
+        Me.cmdJournal.TabIndex = 7
+        Me.cmdJournal.Text = "Journal"
+        Me.cmdJournal.UseVisualStyleBackColor = False
         '
         'grpSelectMedia
         '
@@ -364,9 +364,9 @@ Partial Class frmMainWin
         Me.grpSelectMedia.Controls.Add(Me.cmdBook)
         Me.grpSelectMedia.Controls.Add(Me.cmdPresentation)
         Me.grpSelectMedia.Controls.Add(Me.cmdPodcast)
-        Me.grpSelectMedia.Controls.Add(Me.Button3)
+        Me.grpSelectMedia.Controls.Add(Me.cmdBlog)
         Me.grpSelectMedia.Controls.Add(Me.cmdWebSite)
-        Me.grpSelectMedia.Controls.Add(Me.Button1)
+        Me.grpSelectMedia.Controls.Add(Me.cmdJournal)
         Me.grpSelectMedia.Location = New System.Drawing.Point(12, 321)
         Me.grpSelectMedia.Name = "grpSelectMedia"
         Me.grpSelectMedia.Size = New System.Drawing.Size(638, 53)
@@ -410,17 +410,17 @@ Partial Class frmMainWin
         Me.cmdPodcast.Text = "Podcast"
         Me.cmdPodcast.UseVisualStyleBackColor = False
         '
-        'Button3
+        'cmdBlog
         '
-        Me.Button3.BackColor = System.Drawing.Color.Silver
-        Me.Button3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button3.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button3.Location = New System.Drawing.Point(531, 19)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(99, 23)
-        Me.Button3.TabIndex = 12
-        Me.Button3.Text = "Blog"
-        Me.Button3.UseVisualStyleBackColor = False
+        Me.cmdBlog.BackColor = System.Drawing.Color.Silver
+        Me.cmdBlog.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.cmdBlog.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdBlog.Location = New System.Drawing.Point(531, 19)
+        Me.cmdBlog.Name = "cmdBlog"
+        Me.cmdBlog.Size = New System.Drawing.Size(99, 23)
+        Me.cmdBlog.TabIndex = 12
+        Me.cmdBlog.Text = "Blog"
+        Me.cmdBlog.UseVisualStyleBackColor = False
         '
         'cmdWebSite
         '
@@ -553,7 +553,7 @@ Partial Class frmMainWin
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents cmdJournal As System.Windows.Forms.Button
     Friend WithEvents txtIssueNum As System.Windows.Forms.TextBox
     Friend WithEvents txtVolume As System.Windows.Forms.TextBox
     Friend WithEvents txtPlacePublished As System.Windows.Forms.TextBox
@@ -571,7 +571,7 @@ Partial Class frmMainWin
     Friend WithEvents cmdBook As System.Windows.Forms.Button
     Friend WithEvents cmdPresentation As System.Windows.Forms.Button
     Friend WithEvents cmdPodcast As System.Windows.Forms.Button
-    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents cmdBlog As System.Windows.Forms.Button
     Friend WithEvents ApplicationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents QuitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -1,6 +1,6 @@
 Public Class frmMainWin
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub cmdJournal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdJournal.Click
         frmJournal.Show()
         ' No field is checked, so empty boxes still leave their separators. For example, Smith,
         ' 2010, Cells, Bio, 4, 2, 10 and 20 give "Smith. 2010. Cells. Bio. 4(2). pp. 10 - 20."
@@ -45,7 +45,7 @@ Public Class frmMainWin
         frmPodcast.txtReferenceBox.Text = txtAuthors.Text & ". " & txtPubYear.Text & ". " & txtSourceTitle.Text & ". [Audio Podcast]. " & txtWebAddress.Text & ". (" & txtDateAccessed.Text & ")."
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub cmdBlog_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBlog.Click
         frmBlog.Show()
         frmBlog.txtReferenceBox.Text = txtAuthors.Text & ". " & txtPubYear.Text & ". " & txtSourceTitle.Text & ". [Weblog]. " & txtWebAddress.Text & ". (" & txtDateAccessed.Text & ")."
     End Sub

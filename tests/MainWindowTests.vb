@@ -34,12 +34,12 @@ Public Class MainWindowTests
     End Function
 
     <Theory>
-    <InlineData("Button1", "Journal", "Okafor. 2019. Tidal Mills. Water History. 11(3). pp. 201 - 219.")>
+    <InlineData("cmdJournal", "Journal", "Okafor. 2019. Tidal Mills. Water History. 11(3). pp. 201 - 219.")>
     <InlineData("cmdBook", "Book", "Okafor. 2019. Tidal Mills. 2nd edn. Leeds. Quay Press. ")>
     <InlineData("cmdWebSite", "Web Site", "Okafor. 2019. Tidal Mills. [WWW]. www.mills.org. (4 June 2020).")>
     <InlineData("cmdPresentation", "Presentation", "Okafor. 2019. Tidal Mills. Leeds. 4 June 2020.")>
     <InlineData("cmdPodcast", "Podcast", "Okafor. 2019. Tidal Mills. [Audio Podcast]. www.mills.org. (4 June 2020).")>
-    <InlineData("Button3", "Blog", "Okafor. 2019. Tidal Mills. [Weblog]. www.mills.org. (4 June 2020).")>
+    <InlineData("cmdBlog", "Blog", "Okafor. 2019. Tidal Mills. [Weblog]. www.mills.org. (4 June 2020).")>
     Public Sub MediaButtonShowsReferenceInItsWindow(ByVal button As String, ByVal title As String, ByVal expected As String)
         Dim window = ClickMedia(button, title)
         Assert.True(window.Visible)
